@@ -11,6 +11,10 @@ namespace ArcGISCommon
 		System.Threading.Tasks.Task HideAsync();
 	}
 
+	public interface ICIMSymbol
+	{
+	}
+
 	public interface ICIMSymbolReference
 	{
 		ICIMSymbol Symbol { get; set; }
@@ -61,6 +65,10 @@ namespace ArcGISCommon
 		System.Threading.Tasks.Task SetAngleAsync(double angle);
 	}
 
+	public interface IPolyline
+	{
+	}
+
 	public interface IPolylineAnnotation : IAnnotation
 	{
 		System.Threading.Tasks.Task SetGeometryAsync(IPolyline polyline);
@@ -93,6 +101,10 @@ namespace ArcGISCommon
 		TSettings LoadSettings(System.IO.Stream inputStream);
 		void SaveSettings(TSettings settings);
 		void SaveSettings(TSettings settings, System.IO.Stream outputStream);
+	}
+
+	public interface ISpatialReference
+	{
 	}
 
 	public interface ISpatialConverter

@@ -1,0 +1,2 @@
+Public Class AgreeTermsConfirmForm
+End Class
