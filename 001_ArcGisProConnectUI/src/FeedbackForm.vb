@@ -100,9 +100,9 @@ Public Class FeedbackForm
         ' sends 20, General 19, Bug 1.
         aBuf.Append(aType.GetHashCode.ToString)
         aBuf.Append("&summary=")
-        aBuf.Append(FBSummaryTxBx.Text)
+        aBuf.Append(System.Net.WebUtility.UrlEncode(FBSummaryTxBx.Text))
         aBuf.Append("&description=")
-        aBuf.Append(FBCommentTx.Text)
+        aBuf.Append(System.Net.WebUtility.UrlEncode(FBCommentTx.Text))
         aBuf.Append("&feedback=")
         aBuf.Append(aExpCode)
         aBuf.Append("&sysInfo=")
@@ -111,7 +111,7 @@ Public Class FeedbackForm
         aBuf.Append("&version=")
         aBuf.Append(aVersion)
         aBuf.Append("&user=")
-        aBuf.Append(FBEmailTx.Text)
+        aBuf.Append(System.Net.WebUtility.UrlEncode(FBEmailTx.Text))
         FBSendBn.Text = "Sending..."
         ' Forces a repaint so "Sending..." shows before the send blocks the UI thread.
         Update()

@@ -222,7 +222,10 @@ Public Class SettingsForm
             regKey = Registry.LocalMachine.OpenSubKey(regPath, False)
             ' Logging happens only when the EnableLog value under this machine-wide key converts
             ' to True. A missing key leaves logging off.
-            If regKey IsNot Nothing Then logValue = regKey.GetValue("EnableLog")
+            If regKey IsNot Nothing Then
+                logValue = regKey.GetValue("EnableLog")
+                regKey.Close()
+            End If
 
             If logValue Then
                 ' File number 2 must not be open elsewhere when this runs, or FileOpen throws.

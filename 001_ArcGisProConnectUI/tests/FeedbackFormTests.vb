@@ -32,15 +32,17 @@ Public Class FeedbackFormTests
             server.StandardOutput.ReadLine()
             Dim form As FeedbackForm = OpenFeedback(port)
             FillIn(form)
+            form.FBSummaryTxBx.Text = "Footprints & C++ = faster"
+            form.FBEmailTx.Text = "user+gis@example.com"
 
             form.FBSendBn.PerformClick()
 
             Assert.True(form.IsDisposed)
             Assert.Equal("Feedback to http://pol.jallenex.example:" & port & "/pishared/feedback/feedback.php", server.StandardOutput.ReadLine())
             Dim fields As String() = Enumerable.Range(0, 9).Select(Function(i) server.StandardOutput.ReadLine()).ToArray()
-            Assert.Equal({"project=10243", "type=20", "summary=Footprints", "description=Draw them  faster", "feedback=5-Excellent"}, fields.Take(5))
+            Assert.Equal({"project=10243", "type=20", "summary=Footprints & C++ = faster", "description=Draw them  faster", "feedback=5-Excellent"}, fields.Take(5))
             Assert.StartsWith("sysInfo=", fields(5))
-            Assert.Equal({"organization=", "version=" & GetType(FeedbackForm).Assembly.GetName().Version.ToString(), "user=user@example.com"}, fields.Skip(6))
+            Assert.Equal({"organization=", "version=" & GetType(FeedbackForm).Assembly.GetName().Version.ToString(), "user=user+gis@example.com"}, fields.Skip(6))
         Finally
             server.Kill()
         End Try

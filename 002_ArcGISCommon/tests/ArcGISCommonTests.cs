@@ -55,7 +55,18 @@ namespace ArcGISCommon.Tests
 		[Fact]
 		public async Task PointsKeepTheInputOrderAndRepeatTheFirstLast()
 		{
-			var points = await new LatLongCsvParser(new PlainConverter()).CsvToPointsAsync("40.5,-75.25,41,-76,42,-77", new Wgs84Layer());
+			// Dot decimals are read the same where the culture writes a comma.
+			var culture = System.Globalization.CultureInfo.CurrentCulture;
+			System.Globalization.CultureInfo.CurrentCulture = new System.Globalization.CultureInfo("de-DE");
+			IList<IMapPoint> points;
+			try
+			{
+				points = await new LatLongCsvParser(new PlainConverter()).CsvToPointsAsync("40.5,-75.25,41,-76,42,-77", new Wgs84Layer());
+			}
+			finally
+			{
+				System.Globalization.CultureInfo.CurrentCulture = culture;
+			}
 
 			Assert.Equal(new[] { -75.25, -76, -77, -75.25 }, points.Select(p => p.X));
 			Assert.Equal(new[] { 40.5, 41, 42, 40.5 }, points.Select(p => p.Y));

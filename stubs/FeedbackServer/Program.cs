@@ -1,6 +1,6 @@
 // Stand-in for the feedback server that FeedbackForm posts to, which cannot be had here.
-// It listens at the port given on its command line, prints the fields of each feedback as it got
-// them and answers 200. Point the form at it with http_proxy=http://127.0.0.1:PORT.
+// It listens at the port given on its command line, prints the fields of each feedback, decoded,
+// and answers 200. Point the form at it with http_proxy=http://127.0.0.1:PORT.
 using System;
 using System.IO;
 using System.Net;
@@ -24,7 +24,7 @@ namespace FeedbackServer
 					Console.WriteLine("Feedback to " + context.Request.Url);
 					foreach (var field in reader.ReadToEnd().Split('&'))
 					{
-						Console.WriteLine(field);
+						Console.WriteLine(WebUtility.UrlDecode(field));
 					}
 				}
 				context.Response.StatusCode = 200;
