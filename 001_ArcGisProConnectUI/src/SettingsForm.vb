@@ -347,7 +347,7 @@ Public Class SettingsForm
         End If
     End Sub
 
-    Private Sub SyncImageToMapCB_CheckStateChanged(sender As System.Object, e As System.EventArgs) Handles SyncImageToMapCkBx.CheckedChanged
+    Private Sub SyncImageToMapCkBx_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles SyncImageToMapCkBx.CheckedChanged
         RaiseEvent MapToImageSettingsChanged(Me, Nothing)
     End Sub
 
