@@ -184,9 +184,9 @@ Public Class SettingsForm
         Settings.DisplayCountourLines = DisplayContourLinesCheckBox.Checked
         ' The distance text is stored as typed, without checking that it is a number.
         Settings.MajorDistance = MajorDistanceTxtBx.Text
-        Settings.MajorColor = MajorColor.ToString
+        Settings.MajorColor = MajorColor
         Settings.MinorDistance = MinorDistanceTxtBx.Text
-        Settings.MinorColor = MinorColor.ToString
+        Settings.MinorColor = MinorColor
 
         Dim settingsManager As New ArcGISProCommon.SettingsManager()
         settingsManager.SaveSettings(Settings)
@@ -330,8 +330,7 @@ Public Class SettingsForm
         If Red.Length = 1 Then Red = 0 & Red
         If Green.Length = 1 Then Green = 0 & Green
         If Blue.Length = 1 Then Blue = 0 & Blue
-        Dim Value As String = "#" & Red & Green & Blue
-        Return Value
+        Return "#" & Red & Green & Blue
     End Function
 
     ''' <summary>
